@@ -22,7 +22,7 @@ Public Class JobsTests
         IO.File.Delete(database)
     End Sub
 
-    ' Reads the database apart from the program: one line a record, "id|name|address", by id.
+    ' Runs SQL on the database apart from the program; returns one line a record, "id|name|address".
     Private Function Query(ByVal sql As String) As List(Of String)
         Dim rows As New List(Of String)
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & database)
@@ -153,24 +153,22 @@ Public Class JobsTests
         Assert.Equal("U-0260002|Carlos|Av. B de 2", Fields(main))
     End Sub
 
+    ' Picks a field and types a criterion in PROCURAR, opened from the main window, and searches.
+    Private Function Search(ByVal main As CRUD_VBNET.PRINCIPAL, ByVal field As String, ByVal criterion As String) As CRUD_VBNET.PROCURAR
+        main.btnProcurar.PerformClick()
+        Dim procurar = Forms.PROCURAR
+        procurar.cboProcurar.Text = field
+        procurar.txtCriterio.Text = criterion
+        procurar.btnProcurar.PerformClick()
+        Return procurar
+    End Function
+
     <Fact>
     Public Sub ProcurarShowsTheMatchesAndCloses()
         Dim main = Start()
-        main.btnProcurar.PerformClick()
-        Forms.PROCURAR.cboProcurar.Text = "Nome"
-        Forms.PROCURAR.txtCriterio.Text = "ana"
-        Forms.PROCURAR.btnProcurar.PerformClick()
+        Assert.True(Search(main, "Nome", "ana").IsDisposed)
         Assert.Equal("U-0260001|Mariana|Rua A de 1", Fields(main))
-        Assert.Empty(messages)
-    End Sub
-
-    <Fact>
-    Public Sub ProcurarByEnderecoWithAQuote()
-        Dim main = Start()
-        main.btnProcurar.PerformClick()
-        Forms.PROCURAR.cboProcurar.Text = "Endereco"
-        Forms.PROCURAR.txtCriterio.Text = "d'av"
-        Forms.PROCURAR.btnProcurar.PerformClick()
+        Search(main, "Endereco", "d'av")
         Assert.Equal("U-0260003|Bruno|Travessa D'Avila de 1", Fields(main))
         Assert.Empty(messages)
     End Sub
@@ -178,13 +176,8 @@ Public Class JobsTests
     <Fact>
     Public Sub ProcurarAsksForBothFieldsAndFecharCloses()
         Dim main = Start()
-        main.btnProcurar.PerformClick()
-        Dim procurar = Forms.PROCURAR
-        procurar.txtCriterio.Text = "ana"
-        procurar.btnProcurar.PerformClick()
-        procurar.cboProcurar.Text = "Nome"
-        procurar.txtCriterio.Text = ""
-        procurar.btnProcurar.PerformClick()
+        Search(main, "", "ana")
+        Dim procurar = Search(main, "Nome", "")
         Assert.Equal({"Informe os campos!", "Informe os campos!"}, messages)
         Assert.Equal("U-0260003|Bruno|Travessa D'Avila de 3", Fields(main))
         procurar.btnFechar.PerformClick()
@@ -194,7 +187,7 @@ Public Class JobsTests
     <Fact>
     Public Sub RefrescaLocksAndShowsAllAfterASearch()
         Dim main = Start()
-        main.preencherDados("Select * from sim where name like '%Carlos%'")
+        Search(main, "Nome", "Carlos")
         main.btnEditar.PerformClick()
         main.btnRefresca.PerformClick()
         Assert.Equal("U-0260003|Bruno|Travessa D'Avila de 3", Fields(main))
