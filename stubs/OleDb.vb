@@ -4,8 +4,6 @@
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
-
         Friend ReadOnly Connection As Mono.Data.Sqlite.SqliteConnection
 
         Public Sub New(ByVal connectionString As String)
@@ -22,7 +20,7 @@ Namespace Global.System.Data.OleDb
             Connection.Close()
         End Sub
 
-        Public Sub Dispose() Implements IDisposable.Dispose
+        Public Sub Dispose()
             Connection.Dispose()
         End Sub
     End Class
