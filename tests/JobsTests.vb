@@ -111,24 +111,7 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub EditarUnlocksThenAtualizarYesSavesAndLocks()
-        Dim main = Start()
-        main.btnEditar.PerformClick()
-        Assert.Equal("ATUALIZAR", main.btnEditar.Text)
-        Assert.False(main.txtnome.ReadOnly Or main.txtendereco.ReadOnly)
-        main.txtnome.Text = "Bruna"
-        main.txtendereco.Text = "Rua C"
-        replies.Enqueue(DialogResult.Yes)
-        main.btnEditar.PerformClick()
-        Assert.Equal({"Deseja Salvar as informações ?"}, messages)
-        Assert.Contains("U-0260003|Bruna|Rua C", Records())
-        Assert.Equal("U-0260003|Bruna|Rua C de 3", Fields(main))
-        Assert.Equal("EDITAR", main.btnEditar.Text)
-        Assert.True(main.txtnome.ReadOnly And main.txtendereco.ReadOnly)
-    End Sub
-
-    <Fact>
-    Public Sub AtualizarNoChangesNothingAndLocks()
+    Public Sub EditarUnlocksThenAtualizarSavesOnYesAloneAndLocks()
         Dim main = Start()
         Dim before = Records()
         main.btnEditar.PerformClick()
@@ -136,6 +119,17 @@ Public Class JobsTests
         replies.Enqueue(DialogResult.No)
         main.btnEditar.PerformClick()
         Assert.Equal(before, Records())
+        Assert.Equal("EDITAR", main.btnEditar.Text)
+        Assert.True(main.txtnome.ReadOnly And main.txtendereco.ReadOnly)
+        main.btnEditar.PerformClick()
+        Assert.Equal("ATUALIZAR", main.btnEditar.Text)
+        Assert.False(main.txtnome.ReadOnly Or main.txtendereco.ReadOnly)
+        main.txtendereco.Text = "Rua C"
+        replies.Enqueue(DialogResult.Yes)
+        main.btnEditar.PerformClick()
+        Assert.Equal({"Deseja Salvar as informações ?", "Deseja Salvar as informações ?"}, messages)
+        Assert.Contains("U-0260003|Bruna|Rua C", Records())
+        Assert.Equal("U-0260003|Bruna|Rua C de 3", Fields(main))
         Assert.Equal("EDITAR", main.btnEditar.Text)
         Assert.True(main.txtnome.ReadOnly And main.txtendereco.ReadOnly)
     End Sub
