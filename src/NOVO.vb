@@ -28,15 +28,21 @@ Public Class NOVO
             Exit Sub
         End If
         cn = New OleDbConnection(strcon)
-        cn.Open()
-        ' OLE DB placeholders are positional, so the parameters must be added in the order id,
-        ' name, address.
-        cm = New OleDbCommand("Insert into sim (id,name,address)values(?,?,?) ", cn)
-        cm.Parameters.AddWithValue("?", txtid.Text)
-        cm.Parameters.AddWithValue("?", txtNome.Text)
-        cm.Parameters.AddWithValue("?", txtEndereco.Text)
-        cm.ExecuteNonQuery()
-        cn.Close()
+        Try
+            cn.Open()
+            ' OLE DB placeholders are positional, so the parameters must be added in the order id,
+            ' name, address.
+            cm = New OleDbCommand("Insert into sim (id,name,address)values(?,?,?) ", cn)
+            cm.Parameters.AddWithValue("?", txtid.Text)
+            cm.Parameters.AddWithValue("?", txtNome.Text)
+            cm.Parameters.AddWithValue("?", txtEndereco.Text)
+            cm.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("Erro : " & ex.Message, vbCritical, "Erro")
+            Exit Sub
+        Finally
+            cn.Close()
+        End Try
 
         MsgBox("Dados salvo com sucesso!", MsgBoxStyle.Information, "Aviso")
         txtEndereco.Clear()

@@ -91,8 +91,16 @@ Public Class JobsTests
         Dim id = novo.txtid.Text
         novo.txtNome.Text = "Ana"
         novo.txtEndereco.Text = "Rua Nova"
+        ' A database that can't be opened: the error is shown and the form stays open to try again.
+        Dim available = strcon
+        strcon &= IO.Path.DirectorySeparatorChar & "missing"
         novo.btnSalvar.PerformClick()
-        Assert.Equal({"Dados salvo com sucesso!"}, messages)
+        Assert.False(novo.IsDisposed)
+        strcon = available
+        novo.btnSalvar.PerformClick()
+        Assert.StartsWith("Erro : ", messages(0))
+        Assert.Equal("Dados salvo com sucesso!", messages(1))
+        Assert.Equal(2, messages.Count)
         Assert.Contains(id & "|Ana|Rua Nova", Records())
         Assert.Equal(id & "|Ana|Rua Nova de 4", Fields(main))
         Assert.True(novo.IsDisposed)
