@@ -13,7 +13,7 @@ Public Class NOVO
         algarismo = Format(Int(Rnd() * 9999), "0000")
 
         'Pegue só o ano e subtraia 2000 para ter um abreviado de 2 numeros  não é obrigatório usar os quatro digitos para o ano
-        Dim ano As String = "0" & Year(Now) - 2000
+        Dim ano As String = Format(Year(Now) - 2000, "00")
         Dim identificador1 As String = "U-" + ano + algarismo ' junta o ano com o número aleatório
         txtid.Text = (identificador1)
     End Sub

@@ -65,7 +65,7 @@ Public Class JobsTests
     <Fact>
     Public Sub GeraIdentificadorGivesUYearAndFourDigits()
         Forms.NOVO.GeraIdentificador()
-        Assert.Matches("^U-0" & (Now.Year - 2000) & "[0-9]{4}$", Forms.NOVO.txtid.Text)
+        Assert.Matches("^U-" & Now.ToString("yy") & "[0-9]{4}$", Forms.NOVO.txtid.Text)
     End Sub
 
     <Fact>
