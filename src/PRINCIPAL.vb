@@ -36,11 +36,11 @@ Public Class PRINCIPAL
       txtnome.DataBindings.Add(New Binding("Text", bsource, "name", True))
       txtendereco.DataBindings.Add(New Binding("Text", bsource, "address", True))
 
-      cn.Close()
-      cn.Dispose()
-
     Catch ex As Exception
       MessageBox.Show("Erro : " & ex.Message)
+    Finally
+      cn.Close()
+      cn.Dispose()
     End Try
   End Sub
 
@@ -73,15 +73,20 @@ Public Class PRINCIPAL
 
       If res = Windows.Forms.DialogResult.Yes Then
         cn = New OleDb.OleDbConnection(strcon)
-        cn.Open()
-        ' OLE DB matches parameters by position, not name, so the Add calls must follow the order
-        ' of the ? marks.
-        cm = New OleDb.OleDbCommand("Update sim set name = ?, address = ? where id = ? ", cn)
-        cm.Parameters.AddWithValue("@name", txtnome.Text)
-        cm.Parameters.AddWithValue("@address", txtendereco.Text)
-        cm.Parameters.AddWithValue("@id", txtid.Text)
-        cm.ExecuteNonQuery()
-        cn.Close()
+        Try
+          cn.Open()
+          ' OLE DB matches parameters by position, not name, so the Add calls must follow the order
+          ' of the ? marks.
+          cm = New OleDb.OleDbCommand("Update sim set name = ?, address = ? where id = ? ", cn)
+          cm.Parameters.AddWithValue("@name", txtnome.Text)
+          cm.Parameters.AddWithValue("@address", txtendereco.Text)
+          cm.Parameters.AddWithValue("@id", txtid.Text)
+          cm.ExecuteNonQuery()
+        Catch ex As Exception
+          MessageBox.Show("Erro : " & ex.Message)
+        Finally
+          cn.Close()
+        End Try
         preencherDados("Select * from sim order by name")
       End If
 
@@ -98,12 +103,18 @@ Public Class PRINCIPAL
     res = MessageBox.Show("Deseja realmente excluir esta informação ?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
     If res = Windows.Forms.DialogResult.Yes Then
       cn = New OleDb.OleDbConnection(strcon)
-      cn.Open()
-      cm = New OleDb.OleDbCommand("Delete from sim where id = ? ", cn)
-      ' Deletes the record whose ID is currently bound to txtid.
-      cm.Parameters.AddWithValue("@id", txtid.Text)
-      cm.ExecuteNonQuery()
-      cn.Close()
+      Try
+        cn.Open()
+        cm = New OleDb.OleDbCommand("Delete from sim where id = ? ", cn)
+        ' Deletes the record whose ID is currently bound to txtid.
+        cm.Parameters.AddWithValue("@id", txtid.Text)
+        cm.ExecuteNonQuery()
+      Catch ex As Exception
+        MessageBox.Show("Erro : " & ex.Message)
+        Exit Sub
+      Finally
+        cn.Close()
+      End Try
       MsgBox("Deletado com sucesso !", MsgBoxStyle.Information, "Message")
       preencherDados("Select * from sim order by name")
     End If
