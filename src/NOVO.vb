@@ -18,7 +18,7 @@ Public Class NOVO
         txtid.Text = (identificador1)
     End Sub
 
-    Private Sub ADD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub NOVO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.GeraIdentificador()
     End Sub
 

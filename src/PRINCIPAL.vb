@@ -45,7 +45,7 @@ Public Class PRINCIPAL
   End Sub
 
 
-  Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+  Private Sub PRINCIPAL_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
     preencherDados("Select * from sim order by name")
 
     txtendereco.ReadOnly = True
