@@ -14,8 +14,7 @@ Public Class NOVO
 
         'Pegue só o ano e subtraia 2000 para ter um abreviado de 2 numeros  não é obrigatório usar os quatro digitos para o ano
         Dim ano As String = Format(Year(Now) - 2000, "00")
-        Dim identificador1 As String = "U-" + ano + algarismo ' junta o ano com o número aleatório
-        txtid.Text = (identificador1)
+        txtid.Text = "U-" + ano + algarismo ' junta o ano com o número aleatório
     End Sub
 
     Private Sub NOVO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
